@@ -156,7 +156,7 @@ Partial Class ForEachForm
         Me.gbxGenericForEachRewritten.Size = New System.Drawing.Size(400, 48)
         Me.gbxGenericForEachRewritten.TabIndex = 7
         Me.gbxGenericForEachRewritten.TabStop = False
-        Me.gbxGenericForEachRewritten.Text = "Generic for each"
+        Me.gbxGenericForEachRewritten.Text = "Generic for each rewritten"
         '
         'txtGenericForEachRewritten
         '
