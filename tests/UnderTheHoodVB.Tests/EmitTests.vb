@@ -7,10 +7,8 @@ Public Class EmitTests
     <InlineData("ExecuteExpressionTreeMethod", False)>
     <InlineData("ExecuteExpressionTreeMethod", True)>
     Sub EmitWindowWritesWhatDynamicTypeWrites(methodName As String, throwEx As Boolean)
-        Dim modelLines As New List(Of String)
-        GetType(DynamicType).GetMethod(methodName).Invoke(Nothing, {New Action(Of String)(AddressOf modelLines.Add), throwEx})
         ' The stack trace comes last and differs between the two types.
-        Dim expected = modelLines.Take(If(throwEx, 4, 3)).ToList()
+        Dim expected = DynamicTypeTests.Write(methodName, throwEx).Take(If(throwEx, 4, 3)).ToList()
 
         Dim emitForm As New EmitForm(methodName)
         ' The other button first: each click shows only its own lines.
