@@ -35,6 +35,7 @@ Public NotInheritable Class TypeFactory
     End Function
 
     Private Shared ReadOnly InvokeWriter As MethodInfo = GetType(Action(Of String)).GetMethod("Invoke")
+    Private Shared ReadOnly NewException As ConstructorInfo = GetType(Exception).GetConstructor({GetType(String)})
 
     ' Pushes the writer and the message, then calls the writer.
     Private Shared Sub EmitWrite(il As ILGenerator, message As String)
@@ -56,7 +57,7 @@ Public NotInheritable Class TypeFactory
         il.Emit(OpCodes.Ldarg_1)
         il.Emit(OpCodes.Brfalse, noThrow)
         il.Emit(OpCodes.Ldstr, "Well, that's it for you!")
-        il.Emit(OpCodes.Newobj, GetType(Exception).GetConstructor({GetType(String)}))
+        il.Emit(OpCodes.Newobj, NewException)
         il.Emit(OpCodes.Throw)
         il.MarkLabel(noThrow)
         EmitWrite(il, "Emit method finished successfully.")
@@ -110,7 +111,7 @@ Public NotInheritable Class TypeFactory
                 Expression.Block(GetType(Void),
                     write(Expression.Constant("Entered Expression Tree method.")),
                     Expression.IfThen(throwEx,
-                        Expression.Throw(Expression.[New](GetType(Exception).GetConstructor({GetType(String)}),
+                        Expression.Throw(Expression.[New](NewException,
                                                           Expression.Constant("Well, that's it for you!")))),
                     write(Expression.Constant("Expression Tree method finished successfully.")),
                     Expression.Assign(finished, Expression.Constant(True))),
