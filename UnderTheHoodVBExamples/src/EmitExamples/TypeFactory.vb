@@ -4,7 +4,7 @@ Imports System.Reflection.Emit
 
 Namespace EmitExamples
 ''' <summary>
-''' Builds at run time the type that DynamicType.cs (003_part) models: InternalILMethod and
+''' Builds at run time the type that DynamicType/src/DynamicType.cs models: InternalILMethod and
 ''' ExecuteILMethod written as IL, ExecuteExpressionTreeMethod compiled from an expression tree.
 ''' </summary>
 Public NotInheritable Class TypeFactory
