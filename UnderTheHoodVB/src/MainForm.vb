@@ -40,11 +40,7 @@ Public Class MainForm
         lambdaForm.Text &= " (hard)"
         lambdaForm.Show()
     End Sub
-    ''' <summary>
-    ''' The method name differs from the button's, but the Handles clause is what binds it to
-    ''' btnInsaneLambda. Renaming the method is harmless; changing that clause unhooks the button.
-    ''' </summary>
-    Private Sub btnSuperComplexLambda_Click(sender As System.Object, _
+    Private Sub btnInsaneLambda_Click(sender As System.Object, _
                                           e As System.EventArgs) _
                             Handles btnInsaneLambda.Click
         Dim lambdaForm As LambdaForm = _
